@@ -43,4 +43,14 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.AKB48scroll2.My.MySettings
+            Get
+                Return Global.AKB48scroll2.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
