@@ -20,6 +20,33 @@ Partial Public Class AKB48scroll2
         ' the file is missing.
         System.Diagnostics.Process.Start(path)
     End Sub
+    Private Sub p1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles p1.Click
+        Timer1.Enabled = False
+        Timer2.Enabled = False
+        Timer3.Enabled = False
+        Timer4.Enabled = False
+        Call sen()
+    End Sub
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        p1.Left = slide(p1.Left, Me.Width / 2 - p1.Width / 2, Timer1)
+    End Sub
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        p1.Left = slide(p1.Left, Me.Width / 2 - p1.Width / 2, Timer2)
+    End Sub
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        p1.Top = slide(p1.Top, Me.Height / 2 - p1.Height / 2, Timer3)
+    End Sub
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
+        p1.Top = slide(p1.Top, Me.Height / 2 - p1.Height / 2, Timer4)
+    End Sub
+    ' Moves pos 10 pixels toward the centre; at the centre, never past it, the timer stops.
+    Private Function slide(ByVal pos As Integer, ByVal centre As Integer, ByVal t As Timer) As Integer
+        If Math.Abs(centre - pos) <= 10 Then
+            t.Enabled = False
+            Return centre
+        End If
+        Return pos + 10 * Math.Sign(centre - pos)
+    End Function
     Private Sub c()
         Randomize()
         ' Int(256 * Rnd()) stays within 0 to 255, the range Color.FromArgb accepts, e.g. 0.5 gives
