@@ -57,9 +57,9 @@ Public Class SlideTests
         Using form = WindowTests.StartForm()
             For i As Integer = 1 To 40
                 Raise(form.p1, "OnClick")
-                Raise(Timers(form)(CInt(form.hoko.Text) - 1), "OnTick")
-                Dim running = Timers(form).Where(Function(x) x.Enabled).ToArray()
-                Assert.Equal(New Timer() {Timers(form)(CInt(form.hoko.Text) - 1)}, running)
+                Dim sliding As Timer = Timers(form)(CInt(form.hoko.Text) - 1)
+                Raise(sliding, "OnTick")
+                Assert.Equal(New Timer() {sliding}, Timers(form).Where(Function(x) x.Enabled).ToArray())
             Next
         End Using
     End Sub
