@@ -47,7 +47,7 @@ Partial Public Class AKB48scroll2
         End If
         Return pos + 10 * Math.Sign(centre - pos)
     End Function
-    Private Sub c()
+    Private Sub randomBackColor()
         Randomize()
         ' Int(256 * Rnd()) stays within 0 to 255, the range Color.FromArgb accepts, e.g. 0.5 gives
         ' 128. Anything outside that range makes FromArgb throw.
@@ -73,7 +73,7 @@ Partial Public Class AKB48scroll2
         ' name, it returns Nothing and this line throws.
         p1.BackgroundImage = Me.Controls("a" & ra).BackgroundImage
         ca.Text = Me.Controls("c" & ra).Text
-        Call c()
+        Call randomBackColor()
         Randomize()
         ' 1 to 4 picks the side the picture enters from: left, right, top or bottom.
         Dim rs As Integer = Int(4 * Rnd()) + 1
