@@ -60,9 +60,7 @@ Partial Public Class AKB48scroll2
         Dim b As Integer = Int(256 * Rnd())
         bn.Text = b
 
-        Dim col As Color
-        col = Color.FromArgb(r, g, b)
-        Me.BackColor = col
+        Me.BackColor = Color.FromArgb(r, g, b)
     End Sub
     Private Sub sen()
         Randomize()
